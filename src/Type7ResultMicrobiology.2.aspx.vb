@@ -19,7 +19,7 @@ Partial Public Class LabResult_Type7ResultMicrobiology
         ' Reusing dt for every list works because DataBind copies the rows into ListItems at the
         ' moment it runs. If a DataBind call were moved after a later GetMicroAgents assignment,
         ' that control would be bound to the wrong list.
-        Dim objResultBLL As New Cylaza.Sysatro.CAS.Domain.LabResultBLL
+        Dim objResultBLL As New Cylaza.Mediware.CAS.Domain.LabResultBLL
         Dim dt As New DataTable
 
         'Load Fluorescent Stain

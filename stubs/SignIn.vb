@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Stand-in for the larger system's sign-in page, which this project does not hold. It keeps the
 ''' posted hospital, user, outlet and lab codes in the session, as the sign-in does, and returns
-''' to ReturnUrl. It checks no password.
+''' to ReturnUrl, when given. It checks no password.
 ''' </summary>
 Public Class SignIn
     Implements IHttpHandler, System.Web.SessionState.IRequiresSessionState
@@ -19,7 +19,8 @@ Public Class SignIn
             For Each key As String In Keys
                 context.Session(key) = context.Request.Form(key)
             Next
-            context.Response.Redirect(If(context.Request.QueryString("ReturnUrl"), "/"))
+            If context.Request.QueryString("ReturnUrl") IsNot Nothing Then context.Response.Redirect(context.Request.QueryString("ReturnUrl"))
+            context.Response.Write("Signed in.")
         Else
             context.Response.ContentType = "text/html"
             context.Response.Write("<html><head><title>Sign in</title></head><body><form method=""post"">" &

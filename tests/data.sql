@@ -6,7 +6,8 @@ insert into multihosp_parameter values ('H1', '2', 'Y'), ('H2', '1', 'N');
 
 insert into bill_master values
     ('BB100', 'BM-100', 'H1', 'P-100', 'Asha Menon', 'F', 'Female', '34', '2', '5', 'D1', 'Dr. Rao', 'H1', 'Mes City Hospital', 'OP', 'Outpatient', 'General Medicine', 'Microbiology'),
-    ('BB200', 'BM-200', 'H1', 'P-200', 'Ravi Kumar', 'M', 'Male', null, null, null, null, null, 'H1', 'Mes City Hospital', 'IP', 'Ward 3', 'Surgery', 'Microbiology');
+    ('BB200', 'BM-200', 'H1', 'P-200', 'Ravi Kumar', 'M', 'Male', null, null, null, null, null, 'H1', 'Mes City Hospital', 'IP', 'Ward 3', 'Surgery', 'Microbiology'),
+    ('BB300', 'BM-300', 'H1', 'P-300', 'Noor Ali', 'F', 'Female', '8', '0', '0', null, null, 'H1', 'Mes City Hospital', 'OP', 'Outpatient', 'Paediatrics', 'Microbiology');
 
 insert into test_result (bmc_slno, bmc_cnt, pd_code, tsc_pdcodesub, pdc_testreptype, pg_code, lb_code, sampleno, worklistno, tsc_printed, tsc_resulthideparam, tsc_resultentered) values
     ('BB100', '1', 'MICRO', 'URC', 'M', 'PG7', 'LB1', 'S-100', 'W-100', 'N', 'N', 'N'),
@@ -14,7 +15,8 @@ insert into test_result (bmc_slno, bmc_cnt, pd_code, tsc_pdcodesub, pdc_testrept
     ('BB100', '1', 'HAEM', 'CBC', 'N', 'PG1', 'LB2', 'S-102', 'W-102', 'N', 'N', 'N'),
     ('BB100', '1', 'BIO', 'GLU', 'N', 'PG2', 'LB3', 'S-103', 'W-103', 'N', 'N', 'Y'),
     ('BB200', '1', 'MICRO', 'URC', 'M', 'PG7', 'LB1', 'S-200', 'W-200', 'N', 'Y', 'Y'),
-    ('BB200', '1', 'BIO', 'GLU', 'N', 'PG2', 'LB3', 'S-201', 'W-201', 'N', 'N', 'Y');
+    ('BB200', '1', 'BIO', 'GLU', 'N', 'PG2', 'LB3', 'S-201', 'W-201', 'N', 'N', 'Y'),
+    ('BB300', '1', 'MICRO', 'URC', 'M', 'PG7', 'LB1', 'S-300', 'W-300', 'N', 'N', 'N');
 
 insert into lab_test values ('URC', 'SP1', 'Urine', 'IN1', 'Culture and sensitivity'), ('BLC', 'SP2', 'Blood', null, null);
 

@@ -45,5 +45,5 @@ CONF
 nohup fastcgi-mono-server4 /applications=/:"$root/web" /socket=tcp:127.0.0.1:9000 > "$run/mono.log" 2>&1 &
 echo $! > "$run/mono.pid"
 nginx -c "$run/nginx.conf"
-until curl -s -o /dev/null "http://127.0.0.1:8080/SignIn.aspx"; do sleep 1; done
+until curl -sf -o /dev/null "http://127.0.0.1:8080/SignIn.aspx"; do sleep 1; done
 echo "Site: http://127.0.0.1:8080/LabResult/Type7ResultMicrobiology.aspx"

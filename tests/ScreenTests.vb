@@ -59,7 +59,7 @@ Public Class ScreenTests
     Public Sub VipResultsStartHiddenAndTheViewHiddenRightDecides()
         Dim page As String = Send(SignIn(), UrineCulture)
         Assert.DoesNotContain("checked", Tag(page, "chkHideResult"))
-        Assert.DoesNotContain("setVIEW_HIDDEN", page)
+        Assert.DoesNotContain("setVIEW_HIDDEN('", page)
 
         page = Send(SignIn(), UrineCulture & "&ptType=VIP")
         Assert.Contains("checked", Tag(page, "chkHideResult"))

@@ -7,7 +7,7 @@ root=$(cd "$(dirname "$0")" && pwd)
 run=$root/web/run
 if ! command -v fastcgi-mono-server4 >/dev/null || ! command -v nginx >/dev/null || ! command -v pg_ctlcluster >/dev/null; then
     apt-get update
-    DEBIAN_FRONTEND=noninteractive apt-get install -y mono-runtime mono-fastcgi-server4 nginx-light postgresql
+    DEBIAN_FRONTEND=noninteractive apt-get install -y mono-devel mono-fastcgi-server4 nginx-light postgresql curl
 fi
 dotnet build "$root/src/App.vbproj" -nologo -v q
 

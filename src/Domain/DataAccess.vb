@@ -64,7 +64,11 @@ Namespace Cylaza.Mediware.CAS.Domain
         Function Load(Of T As New)(ByVal row As DataRow) As T
             Dim item As New T
             For Each p As PropertyInfo In Fields(GetType(T))
-                If Not IsDBNull(row(p.Name)) Then p.SetValue(item, Convert.ChangeType(row(p.Name), p.PropertyType)) Else If p.PropertyType Is GetType(String) Then p.SetValue(item, "")
+                If Not IsDBNull(row(p.Name)) Then
+                    p.SetValue(item, Convert.ChangeType(row(p.Name), p.PropertyType))
+                ElseIf p.PropertyType Is GetType(String) Then
+                    p.SetValue(item, "")
+                End If
             Next
             Return item
         End Function

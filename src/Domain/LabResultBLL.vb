@@ -7,6 +7,9 @@ Namespace Cylaza.Mediware.CAS.Domain
     ''' </summary>
     Public Class LabResultBLL
 
+        ''' <summary>The condition that picks one test's saved result in the micro_result tables.</summary>
+        Private Const ResultKeys As String = " where billbookno = @p0 and billno = @p1 and testname = @p2"
+
         Public Function GetMicTypeFormat(ByVal HoCode As String) As String
             Dim dt As DataTable = Query("select mhc_mictypeformat from multihosp_parameter where ho_code = @p0", HoCode)
             Return If(dt.Rows.Count > 0, dt.Rows(0)(0).ToString(), "")
@@ -38,7 +41,7 @@ Namespace Cylaza.Mediware.CAS.Domain
         ''' ProvisionalResult (Y, P or N) and HideResult of the saved result; no row when none is saved.
         ''' </summary>
         Public Function GetProvionalAndHideStatus(ByVal BillBookNo As String, ByVal BillNo As String, ByVal TestCode As String, ByVal TestGroup As String) As DataTable
-            Return Query("select resultstatus as provisionalresult, coalesce(hideresult, 'N') as hideresult from micro_result where billbookno = @p0 and billno = @p1 and testname = @p2", BillBookNo, BillNo, TestCode)
+            Return Query("select resultstatus as provisionalresult, coalesce(hideresult, 'N') as hideresult from micro_result" & ResultKeys, BillBookNo, BillNo, TestCode)
         End Function
 
         ''' <summary>
@@ -82,12 +85,11 @@ Namespace Cylaza.Mediware.CAS.Domain
         ''' The saved result with its organisms and antibiotic rows, or Nothing when none is saved.
         ''' </summary>
         Public Function GetExistingMicrobiologyResultType7(ByVal BillBookNo As String, ByVal BillNo As String, ByVal TestCode As String) As MicrobiologyResultMaster
-            Const Keys As String = " where billbookno = @p0 and billno = @p1 and testname = @p2"
-            Dim dt As DataTable = Query("select * from micro_result" & Keys, BillBookNo, BillNo, TestCode)
+            Dim dt As DataTable = Query("select * from micro_result" & ResultKeys, BillBookNo, BillNo, TestCode)
             If dt.Rows.Count = 0 Then Return Nothing
             Dim master As MicrobiologyResultMaster = Load(Of MicrobiologyResultMaster)(dt.Rows(0))
-            Dim antibiotics As DataTable = Query("select * from micro_result_antibiotic" & Keys & " order by slot, seq", BillBookNo, BillNo, TestCode)
-            For Each row As DataRow In Query("select * from micro_result_organism" & Keys & " order by slot", BillBookNo, BillNo, TestCode).Rows
+            Dim antibiotics As DataTable = Query("select * from micro_result_antibiotic" & ResultKeys & " order by slot, seq", BillBookNo, BillNo, TestCode)
+            For Each row As DataRow In Query("select * from micro_result_organism" & ResultKeys & " order by slot", BillBookNo, BillNo, TestCode).Rows
                 Dim organism As MicrobiologyResultOrganism = Load(Of MicrobiologyResultOrganism)(row)
                 organism.Antibiotics = antibiotics.Select("slot = " & organism.Slot).Select(Function(r) Load(Of MicrobiologyResultAntibiotic)(r)).ToList()
                 master.Organisms.Add(organism)
@@ -104,12 +106,12 @@ Namespace Cylaza.Mediware.CAS.Domain
         Public Function SaveMicrobiologyResultType7(ByVal master As MicrobiologyResultMaster, ByVal RequiredAction As String, ByVal CancelFurther As String, ByVal CompleteResult As String, ByVal chkWebKey As String) As String
             Try
                 Dim keys() As Object = {master.BillBookNo, master.BillNo, master.TestName}
-                Dim saved As DataTable = Query("select resultstatus from micro_result where billbookno = @p0 and billno = @p1 and testname = @p2", keys)
+                Dim saved As DataTable = Query("select resultstatus from micro_result" & ResultKeys, keys)
                 If saved.Rows.Count > 0 AndAlso saved.Rows(0)(0).ToString() = "Y" Then Return "V"
                 master.ResultStatus = If(RequiredAction = "A", "Y", If(RequiredAction = "P", "P", "N"))
                 Using connection As NpgsqlConnection = Connect(), transaction As NpgsqlTransaction = connection.BeginTransaction()
                     For Each table As String In {"micro_result_antibiotic", "micro_result_organism", "micro_result"}
-                        Execute(connection, "delete from " & table & " where billbookno = @p0 and billno = @p1 and testname = @p2", keys)
+                        Execute(connection, "delete from " & table & ResultKeys, keys)
                     Next
                     Insert(connection, "micro_result", master, {}, {})
                     Dim keyNames() As String = {"billbookno", "billno", "testname"}

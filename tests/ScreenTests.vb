@@ -12,8 +12,7 @@ Public Class ScreenTests
         Dim browser = NewBrowser()
         Dim signInPage As String = Send(browser, UrineCulture)
         Assert.Contains("btnSignIn", signInPage)
-        Dim page As String = Send(browser, Root & "/SignIn.aspx?ReturnUrl=" & Uri.EscapeDataString(UrineCulture.Substring(Root.Length)), New Net.Http.FormUrlEncodedContent(
-            New Dictionary(Of String, String) From {{"HoCode", "H1"}, {"UserCode", "U1"}, {"UserName", "Admin"}, {"OutletCode", "O1"}, {"lbCode", "LB1"}}))
+        Dim page As String = Send(browser, Root & "/SignIn.aspx?ReturnUrl=" & Uri.EscapeDataString(UrineCulture.Substring(Root.Length)), SignInForm("U1", "H1"))
 
         Assert.Equal("BM-100", InnerText(page, "DivBillNo"))
         Assert.Equal("Asha Menon", InnerText(page, "DivPtName"))

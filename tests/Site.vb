@@ -37,9 +37,14 @@ Public Module Site
     ''' <summary>Signs in through the stand-in, as the larger system's sign-in would.</summary>
     Public Function SignIn(Optional ByVal user As String = "U1", Optional ByVal hospital As String = "H1") As HttpClient
         Dim browser As HttpClient = NewBrowser()
-        Send(browser, Root & "/SignIn.aspx", New FormUrlEncodedContent(New Dictionary(Of String, String) From {
-            {"HoCode", hospital}, {"UserCode", user}, {"UserName", user}, {"OutletCode", "O1"}, {"lbCode", "LB1"}}))
+        Send(browser, Root & "/SignIn.aspx", SignInForm(user, hospital))
         Return browser
+    End Function
+
+    ''' <summary>The sign-in form as a user fills it in.</summary>
+    Public Function SignInForm(ByVal user As String, ByVal hospital As String) As HttpContent
+        Return New FormUrlEncodedContent(New Dictionary(Of String, String) From {
+            {"HoCode", hospital}, {"UserCode", user}, {"UserName", user}, {"OutletCode", "O1"}, {"lbCode", "LB1"}})
     End Function
 
     Public Function Send(ByVal browser As HttpClient, ByVal url As String, Optional ByVal content As HttpContent = Nothing) As String

@@ -258,7 +258,7 @@ Partial Public Class LabResult_Type7ResultMicrobiology
 
     Protected Sub BTNretriveOldData_ServerClick(sender As Object, e As System.EventArgs) Handles BTNretriveOldData.ServerClick
 
-        LoadPreExistingData()
+        LoadPreExistingData(hdnBillBookNo.Value.Trim, hdnBillNo.Value.Trim, hdnTestCode.Value.Trim, hdnTestGroup.Value.Trim, hdnUserCode.Value.Trim)
 
     End Sub
 

@@ -44,8 +44,10 @@ Public Class PrintTests
     <Fact>
     Public Sub RetrieveOldDataRunsTheLoadAgain()
         Dim browser = SignIn()
-        Dim page As String = PostBack(browser, UrineCulture, Send(browser, UrineCulture), "BTNretriveOldData")
-        Assert.Contains("FillExistingDatas('','');", page)
+        Dim page As String = Send(browser, UrineCulture)
+        Dim keys = {"hdnBillBookNo", "hdnBillNo", "hdnTestCode", "hdnTestGroup", "hdnUserCode"}.ToDictionary(Function(id) id, Function(id) Value(page, id))
+        page = PostBack(browser, UrineCulture, page, "BTNretriveOldData", keys)
+        Assert.Contains("FillExistingDatas('LT1','Meera Nair');", page)
         Assert.Contains("loadTabs();", page)
     End Sub
 

@@ -20,7 +20,7 @@ Partial Public Class LabResult_Type7ResultMicrobiology
         ' moment it runs. If a DataBind call were moved after a later GetMicroAgents assignment,
         ' that control would be bound to the wrong list.
         Dim objResultBLL As New Cylaza.Mediware.CAS.Domain.LabResultBLL
-        Dim dt As New DataTable
+        Dim dt As DataTable
 
         'Load Fluorescent Stain
         dt = objResultBLL.GetMicroAgents("FS", "")
@@ -82,7 +82,6 @@ Partial Public Class LabResult_Type7ResultMicrobiology
         End If
 
         'Load Grading
-        dt = New DataTable
         dt = objResultBLL.GetMicroAgents("GD", "")
         cmbGrading.Items.Clear()
         If dt.Rows.Count > 0 Then
@@ -98,7 +97,6 @@ Partial Public Class LabResult_Type7ResultMicrobiology
         End If
 
         'Load Microscopy
-        dt = New DataTable
         dt = objResultBLL.GetMicroAgents("MY", "")
         cmbMicroscopy.Items.Clear()
         If dt.Rows.Count > 0 Then
@@ -114,7 +112,6 @@ Partial Public Class LabResult_Type7ResultMicrobiology
         End If
 
         'Pus Cells
-        dt = New DataTable
         dt = objResultBLL.GetMicroAgents("PC", "")
         cmbPusCells.Items.Clear()
         If dt.Rows.Count > 0 Then
@@ -130,7 +127,6 @@ Partial Public Class LabResult_Type7ResultMicrobiology
         End If
 
         'Epithelial Cells
-        dt = New DataTable
         dt = objResultBLL.GetMicroAgents("EC", "")
         cmbEpithelialCells.Items.Clear()
         If dt.Rows.Count > 0 Then
@@ -146,7 +142,6 @@ Partial Public Class LabResult_Type7ResultMicrobiology
         End If
 
         'Gram Stain
-        dt = New DataTable
         dt = objResultBLL.GetMicroAgents("GS", "")
         cmbGramStain.Items.Clear()
         If dt.Rows.Count > 0 Then
@@ -162,7 +157,6 @@ Partial Public Class LabResult_Type7ResultMicrobiology
         End If
 
         'Betalactamase
-        dt = New DataTable
         ' One "BL" lookup fills cmbBetalactamase and cmbBetalactamase1 to 3, so all four always
         ' offer the same options in the same order.
         dt = objResultBLL.GetMicroAgents("BL", "")
@@ -219,7 +213,6 @@ Partial Public Class LabResult_Type7ResultMicrobiology
         End If
 
         'Extended Spectrum Beta-Lactamase
-        dt = New DataTable
         ' Same four-dropdown pattern as the beta-lactamase lists: one "EB" lookup fills cmbESBL
         ' and cmbESBL1 to 3 with identical options.
         dt = objResultBLL.GetMicroAgents("EB", "")
@@ -270,7 +263,6 @@ Partial Public Class LabResult_Type7ResultMicrobiology
         End If
 
         'Probable Contaminant
-        dt = New DataTable
         ' One "PT" lookup is shared by cmbProbableContaminant and its three numbered copies.
         dt = objResultBLL.GetMicroAgents("PT", "")
         cmbProbableContaminant.Items.Clear()
@@ -320,7 +312,6 @@ Partial Public Class LabResult_Type7ResultMicrobiology
         End If
 
         'VRE
-        dt = New DataTable
         ' One "VR" lookup is shared by cmbVRE and cmbVRE1 to 3.
         dt = objResultBLL.GetMicroAgents("VR", "")
         cmbVRE.Items.Clear()
@@ -371,7 +362,6 @@ Partial Public Class LabResult_Type7ResultMicrobiology
 
 
         'Carbapenemase
-        dt = New DataTable
         ' One "CA" lookup is shared by cmbCarbapenemase and its three numbered copies.
         dt = objResultBLL.GetMicroAgents("CA", "")
         cmbCarbapenemase.Items.Clear()
@@ -421,7 +411,6 @@ Partial Public Class LabResult_Type7ResultMicrobiology
         End If
 
         'AmpC
-        dt = New DataTable
         ' One "AC" lookup is shared by cmbAMPC and cmbAMPC1 to 3.
         dt = objResultBLL.GetMicroAgents("AC", "")
         cmbAMPC.Items.Clear()
@@ -471,7 +460,6 @@ Partial Public Class LabResult_Type7ResultMicrobiology
         End If
 
         'Methicillin Resistance
-        dt = New DataTable
         ' One "MR" lookup is shared by cmbMethicillinResistance and its three numbered copies.
         dt = objResultBLL.GetMicroAgents("MR", "")
         cmbMethicillinResistance.Items.Clear()
@@ -521,7 +509,6 @@ Partial Public Class LabResult_Type7ResultMicrobiology
         End If
 
         'Metallobetalactamase
-        dt = New DataTable
         ' One "ME" lookup is shared by cmbMetallobetalactamase and its three numbered copies.
         dt = objResultBLL.GetMicroAgents("ME", "")
         cmbMetallobetalactamase.Items.Clear()
@@ -571,7 +558,6 @@ Partial Public Class LabResult_Type7ResultMicrobiology
         End If
 
         'Inducible Clindamycin
-        dt = New DataTable
         ' One "IC" lookup is shared by cmbInducibleClindamycin and its three numbered copies. This
         ' is the last list loaded.
         dt = objResultBLL.GetMicroAgents("IC", "")

@@ -22,9 +22,6 @@ Partial Public Class LabResult_Type7ResultMicrobiology
         Try
 
             Dim tmpDt As DataTable
-            Dim i As Integer = 0
-
-            tmpDt = New DataTable
 
             tmpDt = New LabResultBLL().GetAntibioticsWithOrganismCode(OrganismCode)
 
@@ -116,8 +113,7 @@ Partial Public Class LabResult_Type7ResultMicrobiology
 
             Dim tmpResult As String
             Dim LabResultBLL As New Cylaza.Mediware.CAS.Domain.LabResultBLL
-            Dim tmpMasterDTO As New MicrobiologyResultMaster
-            Dim lastRecordDetails As MicrobiologyResultMaster
+            Dim tmpMasterDTO As MicrobiologyResultMaster
 
             tmpMasterDTO = tmpMastDtoItems(0)
 
@@ -152,13 +148,7 @@ Partial Public Class LabResult_Type7ResultMicrobiology
     <System.Web.Services.WebMethod()> _
     Public Shared Function GetExistingData(BillBookNo As String, BillNo As String, Test As String) As MicrobiologyResultMaster
 
-        Dim tmpMasterDTO As New MicrobiologyResultMaster
-        Dim lastRecordDetails As MicrobiologyResultMaster
-
-        lastRecordDetails = New LabResultBLL().GetExistingMicrobiologyResultType7(BillBookNo, BillNo, Test)
-        tmpMasterDTO = lastRecordDetails
-
-        Return tmpMasterDTO
+        Return New LabResultBLL().GetExistingMicrobiologyResultType7(BillBookNo, BillNo, Test)
 
     End Function
 
@@ -167,14 +157,13 @@ Partial Public Class LabResult_Type7ResultMicrobiology
         Dim genFunction As New GenFunction
 
         Dim tmpDT, tmpDT2 As DataTable
-        Dim PrctCode, PrctLbref As String
+        Dim PrctCode As String
         Dim IuString As String
         Dim lastRecordDetails As MicrobiologyResultMaster
         Dim DefaultTechString As String
 
         DefaultTechString = ""
         PrctCode = ""
-        tmpDT2 = New DataTable
         tmpDT2 = New LabResultBLL().GetDefaultLabTechnician(UserCode)
         If tmpDT2.Rows.Count > 0 Then
 
@@ -200,7 +189,6 @@ Partial Public Class LabResult_Type7ResultMicrobiology
 
         genFunction.RunScript(HttpContext.Current.Handler, "FillExistingDatas('" + DefaultTechString.Trim() + "','" + PrctCode.Trim() + "');", True)
 
-        tmpDT = New DataTable
         tmpDT = New LabResultBLL().GetProvionalAndHideStatus(BillBookNo, BillNo, TestCode, TestGroup)
 
         If tmpDT.Rows.Count > 0 Then
@@ -268,9 +256,7 @@ Partial Public Class LabResult_Type7ResultMicrobiology
         Dim genFunction As New GenFunction
 
         Try
-            Dim tmpdatatable As New DataTable
-
-            tmpdatatable = New LabResultBLL().GetResultVerification("", HttpContext.Current.Session("lbCode"), " and TESTRESULT.PDC_TESTREPTYPE in ('M') and testresult.TSC_PDCODESUB='" + Trim(TestCode).Replace("'", "''") + "' ", HttpContext.Current.Session("HoCode"), BillBookNo, "", False, False, False, "")
+            Dim tmpdatatable As DataTable = New LabResultBLL().GetResultVerification("", HttpContext.Current.Session("lbCode"), " and TESTRESULT.PDC_TESTREPTYPE in ('M') and testresult.TSC_PDCODESUB='" + Trim(TestCode).Replace("'", "''") + "' ", HttpContext.Current.Session("HoCode"), BillBookNo, "", False, False, False, "")
 
             If tmpdatatable.Rows.Count > 0 Then
 
@@ -302,8 +288,7 @@ Partial Public Class LabResult_Type7ResultMicrobiology
             bmRow("PdSubCode") = TestCode
             bmRow("REPTYPE") = "M"
 
-            Dim tmpRegdescdt As New DataTable
-            tmpRegdescdt = New LabResultBLL().GetPROGROUPcodeName(BillBookNo, BillNo, TestCode, TestGroup)
+            Dim tmpRegdescdt As DataTable = New LabResultBLL().GetPROGROUPcodeName(BillBookNo, BillNo, TestCode, TestGroup)
 
             If tmpRegdescdt.Rows.Count > 0 Then
 
@@ -339,19 +324,12 @@ Partial Public Class LabResult_Type7ResultMicrobiology
 
             Dim tmpMenuBll As New MenuBLL
             Dim ResultRights As DataTable
-            ResultRights = New DataTable
 
-            Dim StrBuTDynamicString As New System.Text.StringBuilder
-            Dim tempString As String
-
-            tempString = ""
-            ResultRights = New DataTable
             ResultRights = tmpMenuBll.GetUserMenuData(HttpContext.Current.Session("HoCode"), HttpContext.Current.Session("UserCode"), HttpContext.Current.Session("UserName"), "LR", "S", "")
 
             If ResultRights.Rows.Count > 0 Then
 
                 Dim tmpRow As Integer
-                tmpRow = 0
 
                 tmpRow = ResultRights.Select("CMENU_UNIQUEID='ALLOW_TO_VIEW_HIDDEN_RESU'").Count
 
@@ -389,9 +367,7 @@ Partial Public Class LabResult_Type7ResultMicrobiology
 
     Sub SetDefaultSpecimenAndInvstgn()
 
-        Dim specimenAndInvstgn = New DataTable
-
-        specimenAndInvstgn = New LabResultBLL().GetDefaultSpecimenAndInvstgn(hdnTestCode.Value)
+        Dim specimenAndInvstgn As DataTable = New LabResultBLL().GetDefaultSpecimenAndInvstgn(hdnTestCode.Value)
 
         If specimenAndInvstgn.Rows.Count > 0 Then
 
@@ -440,15 +416,12 @@ Partial Public Class LabResult_Type7ResultMicrobiology
             Dim ReportType As String = Request("PdcReptype")
             Dim PtNo As String = Request("Ptno")
 
-            Dim TblSno As New Table
             Dim authRow As DataRow
             Dim ResultRights As DataTable
             Dim ResultCount As Integer
             Dim frmReason, urlStr As String
 
             ResultRights = New MenuBLL().GetUserMenuData(HttpContext.Current.Session("HoCode"), HttpContext.Current.Session("UserCode"), HttpContext.Current.Session("UserName"), "LR", "S", "")
-            ResultCount = 0
-
             ResultCount = ResultRights.Select("CMENU_UNIQUEID='ALLOW_TO_VIEW_HIDDEN_RESU'").Count
 
             Dim authTable As New DataTable
@@ -460,7 +433,6 @@ Partial Public Class LabResult_Type7ResultMicrobiology
             authTable.Columns.Add("REPTYPE")
             authTable.Columns.Add("PGCODE")
 
-            ResultDt = New DataTable()
             ResultDt = New LabResultBLL().GetSelectedResultForTempPrint(BmcSlno)
 
             For Each row In ResultDt.Rows
@@ -504,8 +476,6 @@ Partial Public Class LabResult_Type7ResultMicrobiology
 
             If authTable.Rows.Count > 0 Then
 
-                urlStr = ""
-                frmReason = ""
                 frmReason = "P"
                 urlStr = "ResultPrintPreview.aspx?Page=ResultPreview"
                 urlStr = urlStr + "&PrintStat=N&Mode=" + frmReason

@@ -79,8 +79,7 @@ Partial Class LabResult_Type7ResultMicrobiology
                         End If
                     End If
 
-                    Dim PatientHeaderDetails As New DataTable
-                    PatientHeaderDetails = New LabResultBLL().GetType7HeaderDetailsForResultScreen(hdnBillBookNo.Value.Trim())
+                    Dim PatientHeaderDetails As DataTable = New LabResultBLL().GetType7HeaderDetailsForResultScreen(hdnBillBookNo.Value.Trim())
                     ' With no header row every patient field keeps its markup default, and the
                     ' sample lookup below still runs.
                     If PatientHeaderDetails.Rows.Count > 0 Then
@@ -174,8 +173,7 @@ Partial Class LabResult_Type7ResultMicrobiology
                         End If
                     End If
 
-                    Dim ResultScreenBarcodeNo As New DataTable
-                    ResultScreenBarcodeNo = New LabResultBLL().GetHeaderResultScreenSampleNo(hdnBillBookNo.Value, hdnBillNo.Value, hdnTestCode.Value)
+                    Dim ResultScreenBarcodeNo As DataTable = New LabResultBLL().GetHeaderResultScreenSampleNo(hdnBillBookNo.Value, hdnBillNo.Value, hdnTestCode.Value)
                     If ResultScreenBarcodeNo.Rows.Count > 0 Then
 
                         ' A null sample or worklist number leaves the div with its markup content
@@ -204,7 +202,6 @@ Partial Class LabResult_Type7ResultMicrobiology
                 ' postback can filter it without another query.
                 LoadRights()
                 Dim flag As Int32 = 0
-                flag = 0
                 ' A right is granted when at least one menu row has this unique ID. Without the
                 ' lab-tech right, the done-by field is read-only.
                 flag = CType(ViewState("Rights"), DataTable).Select("CMENU_UNIQUEID='ALLOW_LABTECH_CHANGE'").Count
@@ -214,7 +211,6 @@ Partial Class LabResult_Type7ResultMicrobiology
                     txtDoneBy.Disabled = True
                 End If
 
-                flag = 0
                 flag = CType(ViewState("Rights"), DataTable).Select("CMENU_UNIQUEID='PROVI_RESULTMARK_INENTRY'").Count
                 If flag > 0 Then
                     ' The disabled state is set through the attribute, so removing it re-enables
@@ -224,7 +220,6 @@ Partial Class LabResult_Type7ResultMicrobiology
                     chkProvisionalResult.Attributes.Add("disabled", "disabled")
                 End If
 
-                flag = 0
                 flag = CType(ViewState("Rights"), DataTable).Select("CMENU_UNIQUEID='DIRCT_APRO_MICROBIO_ENTRY'").Count
                 If flag > 0 Then
                     chkApproveResult.Attributes.Remove("disabled")
@@ -236,8 +231,7 @@ Partial Class LabResult_Type7ResultMicrobiology
                 ' The default is "Y". It is changed only when the result ends up hidden.
                 hidRights.Value = "Y"
 
-                Dim dtHidden As New DataTable()
-                dtHidden = New LabResultBLL().GetProvionalAndHideStatus(hdnBillBookNo.Value.Trim, hdnBillNo.Value.Trim, hdnTestCode.Value.Trim, hdnTestGroup.Value.Trim)
+                Dim dtHidden As DataTable = New LabResultBLL().GetProvionalAndHideStatus(hdnBillBookNo.Value.Trim, hdnBillNo.Value.Trim, hdnTestCode.Value.Trim, hdnTestGroup.Value.Trim)
                 If dtHidden.Rows.Count > 0 Then
                     ' "P" marks a provisional result and "Y" an approved one, so at most one of
                     ' the two boxes is checked. Any other value clears both.
@@ -306,9 +300,6 @@ Partial Class LabResult_Type7ResultMicrobiology
         ' A missing key converts to 0. A non-numeric value throws, which Page_Load's handler logs,
         ' skipping the templates, hide status and rights setup that follow.
         flag = CInt(ConfigurationManager.AppSettings("MicroCompletedResult"))
-        If IsNothing(flag) Then
-            flag = 0
-        End If
         ' Only the exact value 1 shows the result-completed marker; any other number hides it.
         If flag = 1 Then
             hdnRsltCompltd.Value = "Y"
@@ -343,9 +334,6 @@ Partial Class LabResult_Type7ResultMicrobiology
         Dim oBLLMenu As MenuBLL
         Dim odtGetGroup As DataTable
         oBLLMenu = New MenuBLL
-        odtGetGroup = New DataTable
-        Dim sb As New StringBuilder
-        Dim str As String = ""
         odtGetGroup = oBLLMenu.GetUserMenuData(Session("HoCode"), Session("UserCode"), Session("UserName"), "LR", "S", "")
         ' The table is stored in ViewState, so it must stay serializable. Each call replaces the
         ' previous rights.

@@ -157,18 +157,18 @@ Partial Public Class LabResult_Type7ResultMicrobiology
         Dim genFunction As New GenFunction
 
         Dim tmpDT, tmpDT2 As DataTable
-        Dim PrctCode As String
+        Dim DefaultTechName As String
         Dim IuString As String
         Dim lastRecordDetails As MicrobiologyResultMaster
-        Dim DefaultTechString As String
+        Dim DefaultTechCode As String
 
-        DefaultTechString = ""
-        PrctCode = ""
+        DefaultTechCode = ""
+        DefaultTechName = ""
         tmpDT2 = New LabResultBLL().GetDefaultLabTechnician(UserCode)
         If tmpDT2.Rows.Count > 0 Then
 
-            PrctCode = tmpDT2.Rows(0).Item("LTC_DESC")
-            DefaultTechString = tmpDT2.Rows(0).Item("LT_CODE")
+            DefaultTechName = tmpDT2.Rows(0).Item("LTC_DESC")
+            DefaultTechCode = tmpDT2.Rows(0).Item("LT_CODE")
 
         End If
         IuString = "I"
@@ -187,7 +187,7 @@ Partial Public Class LabResult_Type7ResultMicrobiology
 
         End If
 
-        genFunction.RunScript(HttpContext.Current.Handler, "FillExistingDatas('" + DefaultTechString.Trim() + "','" + PrctCode.Trim() + "');", True)
+        genFunction.RunScript(HttpContext.Current.Handler, "FillExistingDatas('" + DefaultTechCode.Trim() + "','" + DefaultTechName.Trim() + "');", True)
 
         tmpDT = New LabResultBLL().GetProvionalAndHideStatus(BillBookNo, BillNo, TestCode, TestGroup)
 
